@@ -1,0 +1,419 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        ' Selecting the first entry of each four-band list gives every band a starting selection
+        ' when the form loads.
+        lst4b1.SetSelected(0, True)
+        lst4b2.SetSelected(0, True)
+        lst4b3.SetSelected(0, True)
+        lst4b4.SetSelected(0, True)
+
+    End Sub
+
+    Sub col3()
+        ' This is the same joining as in col but with three digit bands. For example, "4", "7" and
+        ' "2" become 472, and a multiplier of 10 gives 4720.
+        Dim q1 As Decimal = t111.Text & t222.Text & t333.Text
+        Dim v1 As Decimal = q1 * Val(t444.Text)
+        TextBox111.Text = v1
+        TextBox333.Text = t555.Text
+        TextBox666.Text = ((100.0 + Val(t555.Text)) / 100.0) * Val(TextBox111.Text)
+        TextBox444.Text = Val(TextBox666.Text)
+        TextBox777.Text = ((100.0 - Val(t555.Text)) / 100.0) * Val(TextBox111.Text)
+        TextBox555.Text = Val(TextBox777.Text)
+
+    End Sub
+
+    Sub col2()
+
+        ' Three digit bands are joined as text. For example, "1", "0" and "0" become 100, and a
+        ' multiplier of 1000 gives 100000.
+        Dim q1 As Decimal = t11.Text & t22.Text & t33.Text
+        Dim v1 As Decimal = q1 * Val(t44.Text)
+        TextBox11.Text = v1
+        TextBox33.Text = t55.Text
+        TextBox66.Text = ((100.0 + Val(t55.Text)) / 100.0) * Val(TextBox11.Text)
+        TextBox44.Text = Val(TextBox66.Text)
+        TextBox77.Text = ((100.0 - Val(t55.Text)) / 100.0) * Val(TextBox11.Text)
+        TextBox55.Text = Val(TextBox77.Text)
+
+    End Sub
+
+
+    Sub col()
+
+        ' The two digit bands are joined as text before conversion, so "4" and "7" become "47"
+        ' rather than 11. Times a multiplier of 100, that gives 4700 ohms.
+        Dim q5 As Decimal = t1.Text & t2.Text
+        Dim v7 As Decimal = q5 * Val(t3.Text)
+        TextBox1.Text = v7
+        TextBox3.Text = t4.Text
+        ' The upper limit scales the nominal value by (100 + tolerance) / 100. For example, 4700
+        ' at 5 gives 1.05 × 4700 = 4935.
+        TextBox6.Text = ((100.0 + Val(t4.Text)) / 100.0) * Val(TextBox1.Text)
+        ' This copies the upper limit from TextBox6 into TextBox4. TextBox4_TextChanged then
+        ' rewrites TextBox4 from TextBox6 in K or M form.
+        TextBox4.Text = Val(TextBox6.Text)
+        ' The lower limit uses (100 − tolerance) / 100. For example, 4700 at 5 gives 0.95 × 4700 =
+        ' 4465.
+        TextBox7.Text = ((100.0 - Val(t4.Text)) / 100.0) * Val(TextBox1.Text)
+        TextBox5.Text = Val(TextBox7.Text)
+
+    End Sub
+
+    Private Sub lst4b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The first band has no Black case. Any item that matches no case leaves the digit at 0
+        ' and keeps the label's previous colour.
+        Dim nums As Decimal = 0
+        Select Case lst4b1.SelectedItem
+            Case "Brown"
+                nums = 1
+                lbl4b1.BackColor = Color.SaddleBrown
+            Case "Red"
+                nums = 2
+                lbl4b1.BackColor = Color.Red
+            Case "Orange"
+                nums = 3
+                lbl4b1.BackColor = Color.DarkOrange
+            Case "Yellow"
+                nums = 4
+                lbl4b1.BackColor = Color.Yellow
+            Case "Green"
+                nums = 5
+                lbl4b1.BackColor = Color.Green
+            Case "Blue"
+                nums = 6
+                lbl4b1.BackColor = Color.Blue
+            Case "Violet"
+                nums = 7
+                lbl4b1.BackColor = Color.DarkViolet
+            Case "Grey"
+                nums = 8
+                lbl4b1.BackColor = Color.Gray
+            Case "White"
+                nums = 9
+                lbl4b1.BackColor = Color.White
+        End Select
+        ' Every band change writes its value and then recalculates, so the nominal value and both
+        ' limits always reflect the current selections.
+        t1.Text = nums
+        col()
+    End Sub
+
+    Private Sub lst4b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim nums As Decimal = 0
+        Select Case lst4b2.SelectedItem
+            Case "Black"
+                nums = 0
+                lbl4b2.BackColor = Color.Black
+            Case "Brown"
+                nums = 1
+                lbl4b2.BackColor = Color.SaddleBrown
+            Case "Red"
+                nums = 2
+                lbl4b2.BackColor = Color.Red
+            Case "Orange"
+                nums = 3
+                lbl4b2.BackColor = Color.DarkOrange
+            Case "Yellow"
+                nums = 4
+                lbl4b2.BackColor = Color.Yellow
+            Case "Green"
+                nums = 5
+                lbl4b2.BackColor = Color.Green
+            Case "Blue"
+                nums = 6
+                lbl4b2.BackColor = Color.Blue
+            Case "Violet"
+                nums = 7
+                lbl4b2.BackColor = Color.DarkViolet
+            Case "Grey"
+                nums = 8
+                lbl4b2.BackColor = Color.Gray
+            Case "White"
+                nums = 9
+                lbl4b2.BackColor = Color.White
+        End Select
+        t2.Text = nums
+        col()
+    End Sub
+
+    Private Sub lst4b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The multiplier is a power of ten, from 1 for Black up to 1000000000 for White.
+        Dim nubs As Decimal = 0
+        Select Case lst4b3.SelectedItem
+            Case "Black"
+                nubs = 1
+                lbl4b3.BackColor = Color.Black
+            Case "Brown"
+                nubs = 10
+                lbl4b3.BackColor = Color.SaddleBrown
+            Case "Red"
+                nubs = 100
+                lbl4b3.BackColor = Color.Red
+            Case "Orange"
+                nubs = 1000
+                lbl4b3.BackColor = Color.DarkOrange
+            Case "Yellow"
+                nubs = 10000
+                lbl4b3.BackColor = Color.Yellow
+            Case "Green"
+                nubs = 100000
+                lbl4b3.BackColor = Color.Green
+            Case "Blue"
+                nubs = 1000000
+                lbl4b3.BackColor = Color.Blue
+            Case "Violet"
+                nubs = 10000000
+                lbl4b3.BackColor = Color.DarkViolet
+            Case "Grey"
+                nubs = 100000000
+                lbl4b3.BackColor = Color.Gray
+            Case "White"
+                nubs = 1000000000
+                lbl4b3.BackColor = Color.White
+            Case "Gold"
+                ' The D suffix keeps these fractional multipliers as Decimal. Gold then turns 47
+                ' into 4.7 ohms, and Silver turns it into 0.47.
+                nubs = 0.1D
+                lbl4b3.BackColor = Color.Gold
+            Case "Silver"
+                nubs = 0.01D
+                lbl4b3.BackColor = Color.Silver
+        End Select
+
+        t3.Text = nubs
+        col()
+    End Sub
+
+    Private Sub lst4b4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' A colour not listed here leaves the tolerance at 0, so both limits equal the nominal
+        ' value.
+        Dim babs As Decimal = 0
+        Select Case lst4b4.SelectedItem
+
+            Case "Brown"
+                babs = 1
+                lbl4b4.BackColor = Color.SaddleBrown
+            Case "Red"
+                babs = 2
+                lbl4b4.BackColor = Color.Red
+            Case "Green"
+                ' Tolerance values are percentages, so 0.5 here means plus or minus 0.5 percent.
+                babs = 0.5D
+                lbl4b4.BackColor = Color.Green
+            Case "Blue"
+                babs = 0.25D
+                lbl4b4.BackColor = Color.Blue
+            Case "Violet"
+                babs = 0.1D
+                lbl4b4.BackColor = Color.DarkViolet
+            Case "Grey"
+                babs = 0.05D
+                lbl4b4.BackColor = Color.Gray
+            Case "Gold"
+                babs = 5
+                lbl4b4.BackColor = Color.Gold
+            Case "Silver"
+                babs = 10
+                lbl4b4.BackColor = Color.Silver
+        End Select
+        t4.Text = babs
+        col()
+    End Sub
+
+    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The text is compared as a number against 10 ^ 6, which is a Double. For example, 4700000
+        ' is shown as "4.7M".
+        If TextBox1.Text >= (1 * 10 ^ 6) Then
+            TextBox2.Text = (TextBox1.Text / 1000000) & "M"
+        End If
+
+        ' Values from 1000 up to but not including 1000000 get a K suffix. For example, 4700 is
+        ' shown as "4.7K".
+        If TextBox1.Text >= 1000 And TextBox1.Text < (1 * 10 ^ 6) Then
+            TextBox2.Text = (TextBox1.Text / 1000) & "K"
+        End If
+
+        ' Values under 1000 are shown exactly as TextBox1 holds them, with no suffix.
+        If TextBox1.Text < 1000 Then
+            TextBox2.Text = TextBox1.Text
+        End If
+
+    End Sub
+
+
+    Private Sub TextBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' This formats the upper limit held in TextBox6 into TextBox4 with the same M and K
+        ' thresholds as TextBox1_TextChanged.
+        If TextBox6.Text >= (1 * 10 ^ 6) Then
+            TextBox4.Text = (TextBox6.Text / 1000000) & "M"
+        End If
+
+        If TextBox6.Text >= 1000 And TextBox6.Text < (1 * 10 ^ 6) Then
+            TextBox4.Text = (TextBox6.Text / 1000) & "K"
+        End If
+
+        If TextBox6.Text < 1000 Then
+            TextBox4.Text = TextBox6.Text
+        End If
+    End Sub
+
+
+    Private Sub TextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' This formats the lower limit held in TextBox7 into TextBox5 with the same thresholds.
+        If TextBox7.Text >= (1 * 10 ^ 6) Then
+            TextBox5.Text = (TextBox7.Text / 1000000) & "M"
+        End If
+
+        If TextBox7.Text >= 1000 And TextBox7.Text < (1 * 10 ^ 6) Then
+            TextBox5.Text = (TextBox7.Text / 1000) & "K"
+        End If
+
+        If TextBox7.Text < 1000 Then
+            TextBox5.Text = TextBox7.Text
+        End If
+    End Sub
+
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Switching to tab 1 or tab 2 selects the first entry of every list on that tab. Any
+        ' earlier choices there are replaced each time the tab is shown.
+        Select Case TabControl1.SelectedIndex
+
+            Case 1
+
+                lst5b1.SetSelected(0, True)
+                lst5b2.SetSelected(0, True)
+                lst5b3.SetSelected(0, True)
+                lst5b4.SetSelected(0, True)
+                lst5b5.SetSelected(0, True)
+
+            Case 2
+
+                lst6b1.SetSelected(0, True)
+                lst6b2.SetSelected(0, True)
+                lst6b3.SetSelected(0, True)
+                lst6b4.SetSelected(0, True)
+                lst6b5.SetSelected(0, True)
+                lst6b6.SetSelected(0, True)
+
+        End Select
+        Dim ua As Integer
+    End Sub
+
+    Private Sub lst5b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim nums As Decimal = 0
+        Select Case lst5b1.SelectedItem
+            Case "Brown"
+                nums = 1
+                lbl5b1.BackColor = Color.SaddleBrown
+            Case "Red"
+                nums = 2
+                lbl5b1.BackColor = Color.Red
+            Case "Orange"
+                nums = 3
+                lbl5b1.BackColor = Color.DarkOrange
+            Case "Yellow"
+                nums = 4
+                lbl5b1.BackColor = Color.Yellow
+            Case "Green"
+                nums = 5
+                lbl5b1.BackColor = Color.Green
+            Case "Blue"
+                nums = 6
+                lbl5b1.BackColor = Color.Blue
+            Case "Violet"
+                nums = 7
+                lbl5b1.BackColor = Color.DarkViolet
+            Case "Grey"
+                nums = 8
+                lbl5b1.BackColor = Color.Gray
+            Case "White"
+                nums = 9
+                lbl5b1.BackColor = Color.White
+        End Select
+        t11.Text = nums
+        col2()
+    End Sub
+
+    Private Sub lst5b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim nums As Decimal = 0
+        Select Case lst5b2.SelectedItem
+            Case "Black"
+                nums = 0
+                lbl5b2.BackColor = Color.Black
+            Case "Brown"
+                nums = 1
+                lbl5b2.BackColor = Color.SaddleBrown
+            Case "Red"
+                nums = 2
+                lbl5b2.BackColor = Color.Red
+            Case "Orange"
+                nums = 3
+                lbl5b2.BackColor = Color.DarkOrange
+            Case "Yellow"
+                nums = 4
+                lbl5b2.BackColor = Color.Yellow
+            Case "Green"
+                nums = 5
+                lbl5b2.BackColor = Color.Green
+            Case "Blue"
+                nums = 6
+                lbl5b2.BackColor = Color.Blue
+            Case "Violet"
+                nums = 7
+                lbl5b2.BackColor = Color.DarkViolet
+            Case "Grey"
+                nums = 8
+                lbl5b2.BackColor = Color.Gray
+            Case "White"
+                nums = 9
+                lbl5b2.BackColor = Color.White
+        End Select
+        t22.Text = nums
+        col2()
+    End Sub
+
+    Private Sub lst5b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim nums As Decimal = 0
+        Select Case lst5b3.SelectedItem
+            Case "Black"
+                nums = 0
+                lbl5b3.BackColor = Color.Black
+            Case "Brown"
+                nums = 1
+                lbl5b3.BackColor = Color.SaddleBrown
+            Case "Red"
+                nums = 2
+                lbl5b3.BackColor = Color.Red
+            Case "Orange"
+                nums = 3
+                lbl5b3.BackColor = Color.DarkOrange
+            Case "Yellow"
+                nums = 4
+                lbl5b3.BackColor = Color.Yellow
+            Case "Green"
+                nums = 5
+                lbl5b3.BackColor = Color.Green
+            Case "Blue"
+                nums = 6
+                lbl5b3.BackColor = Color.Blue
+            Case "Violet"
+                nums = 7
+                lbl5b3.BackColor = Color.DarkViolet
+            Case "Grey"
+                nums = 8
+                lbl5b3.BackColor = Color.Gray
+            Case "White"
+                nums = 9
+                lbl5b3.BackColor = Color.White
+        End Select
+
+        t33.Text = nums
+        col2()
+    End Sub
+
+End Class
