@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Selecting the first entry of each four-band list gives every band a starting selection
         ' when the form loads.
@@ -63,7 +63,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub lst4b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst4b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b1.SelectedIndexChanged
         ' The first band has no Black case. Any item that matches no case leaves the digit at 0
         ' and keeps the label's previous colour.
         Dim nums As Decimal = 0
@@ -102,7 +102,7 @@ Partial Public Class Form1
         col()
     End Sub
 
-    Private Sub lst4b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst4b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b2.SelectedIndexChanged
         Dim nums As Decimal = 0
         Select Case lst4b2.SelectedItem
             Case "Black"
@@ -140,7 +140,7 @@ Partial Public Class Form1
         col()
     End Sub
 
-    Private Sub lst4b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst4b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b3.SelectedIndexChanged
         ' The multiplier is a power of ten, from 1 for Black up to 1000000000 for White.
         Dim nubs As Decimal = 0
         Select Case lst4b3.SelectedItem
@@ -188,7 +188,7 @@ Partial Public Class Form1
         col()
     End Sub
 
-    Private Sub lst4b4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst4b4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b4.SelectedIndexChanged
         ' A colour not listed here leaves the tolerance at 0, so both limits equal the nominal
         ' value.
         Dim babs As Decimal = 0
@@ -224,7 +224,7 @@ Partial Public Class Form1
         col()
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' The text is compared as a number against 10 ^ 6, which is a Double. For example, 4700000
         ' is shown as "4.7M".
         If TextBox1.Text >= (1 * 10 ^ 6) Then
@@ -245,7 +245,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TextBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
         ' This formats the upper limit held in TextBox6 into TextBox4 with the same M and K
         ' thresholds as TextBox1_TextChanged.
         If TextBox6.Text >= (1 * 10 ^ 6) Then
@@ -262,7 +262,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
         ' This formats the lower limit held in TextBox7 into TextBox5 with the same thresholds.
         If TextBox7.Text >= (1 * 10 ^ 6) Then
             TextBox5.Text = (TextBox7.Text / 1000000) & "M"
@@ -278,7 +278,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Switching to tab 1 or tab 2 selects the first entry of every list on that tab. Any
         ' earlier choices there are replaced each time the tab is shown.
         Select Case TabControl1.SelectedIndex
@@ -304,7 +304,7 @@ Partial Public Class Form1
         Dim ua As Integer
     End Sub
 
-    Private Sub lst5b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst5b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst5b1.SelectedIndexChanged
         Dim nums As Decimal = 0
         Select Case lst5b1.SelectedItem
             Case "Brown"
@@ -339,7 +339,7 @@ Partial Public Class Form1
         col2()
     End Sub
 
-    Private Sub lst5b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst5b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst5b2.SelectedIndexChanged
         Dim nums As Decimal = 0
         Select Case lst5b2.SelectedItem
             Case "Black"
@@ -377,7 +377,7 @@ Partial Public Class Form1
         col2()
     End Sub
 
-    Private Sub lst5b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst5b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst5b3.SelectedIndexChanged
         Dim nums As Decimal = 0
         Select Case lst5b3.SelectedItem
             Case "Black"

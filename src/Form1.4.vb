@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 #Region " Windows Form Designer generated code "
 
-    Private Sub lst5b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst5b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst5b4.SelectedIndexChanged
         ' This stays 0 if the selected item matches no case, so an unexpected item shows 0 rather
         ' than a multiplier.
         Dim I As Decimal = 0
@@ -52,7 +52,7 @@ Partial Public Class Form1
         t44.Text = I
         col2()
     End Sub
-    Private Sub lst5b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst5b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst5b5.SelectedIndexChanged
         ' Tolerance is a percentage. It stays 0 if the item is not one of the eight tolerance
         ' colours.
         Dim J As Decimal = 0
@@ -88,7 +88,7 @@ Partial Public Class Form1
         t55.Text = J
         col2()
     End Sub
-    Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.TextChanged
         ' CDbl throws if the text is empty or not numeric, so TextBox11 must hold a number before
         ' this runs. It parses using the current culture's number format.
         If CDbl(TextBox11.Text) >= 1000000 Then TextBox22.Text = CDbl(TextBox11.Text) / 1000000 & "M"
@@ -99,20 +99,20 @@ Partial Public Class Form1
         ' "470".
         If CDbl(TextBox11.Text) < 1000 Then TextBox22.Text = (TextBox11.Text)
     End Sub
-    Private Sub TextBox44_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox44_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox44.TextChanged
         ' This reads TextBox66 but writes TextBox44, the box whose event it handles. The shortened
         ' text always comes from TextBox66, whatever TextBox44 held before.
         If CDbl(TextBox66.Text) >= 1000000 Then TextBox44.Text = CDbl(TextBox66.Text) / 1000000 & "M"
         If CDbl(TextBox66.Text) >= 1000 And CDbl(TextBox66.Text) < 1000000 Then TextBox44.Text = CDbl(TextBox66.Text) / 1000 & "K"
         If CDbl(TextBox66.Text) < 1000 Then TextBox44.Text = (TextBox66.Text)
     End Sub
-    Private Sub TextBox55_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox55_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox55.TextChanged
         ' This reads TextBox77 and writes TextBox55, with the same ranges as the other shorteners.
         If CDbl(TextBox77.Text) >= 1000000 Then TextBox55.Text = CDbl(TextBox77.Text) / 1000000 & "M"
         If CDbl(TextBox77.Text) >= 1000 And CDbl(TextBox77.Text) < 1000000 Then TextBox55.Text = CDbl(TextBox77.Text) / 1000 & "K"
         If CDbl(TextBox77.Text) < 1000 Then TextBox55.Text = (TextBox77.Text)
     End Sub
-    Private Sub lst6b6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst6b6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b6.SelectedIndexChanged
         ' This is the temperature coefficient in ppm per kelvin. It is 0 for a colour not listed,
         ' such as Black, Green or Grey.
         Dim Y As Decimal = 0
@@ -142,7 +142,7 @@ Partial Public Class Form1
         ' Unlike the other band handlers, this one writes its value without a following col call.
         TextBox13.Text = Y
     End Sub
-    Private Sub lst6b1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst6b1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b1.SelectedIndexChanged
         ' The first digit has no Black case, so a leading zero cannot be chosen. An unmatched item
         ' leaves this at 0.
         Dim U As Decimal = 0
@@ -178,7 +178,7 @@ Partial Public Class Form1
         t111.Text = U
         col3()
     End Sub
-    Private Sub lst6b2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst6b2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b2.SelectedIndexChanged
         Dim M As Decimal = 0
         ' The second and third digits accept Black as 0, unlike the first.
         Select Case lst6b2.SelectedItem
@@ -216,7 +216,7 @@ Partial Public Class Form1
         t222.Text = M
         col3()
     End Sub
-    Private Sub lst6b3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst6b3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b3.SelectedIndexChanged
         Dim N As Decimal = 0
         Select Case lst6b3.SelectedItem
             Case "Black"
@@ -253,7 +253,7 @@ Partial Public Class Form1
         t333.Text = N
         col3()
     End Sub
-    Private Sub lst6b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst6b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b4.SelectedIndexChanged
         ' VB names are not case-sensitive, so this m must not share a method with an M. Here it is
         ' local to this handler.
         Dim m As Decimal = 0
@@ -300,7 +300,7 @@ Partial Public Class Form1
         t444.Text = m
         col3()
     End Sub
-    Private Sub lst6b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst6b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b5.SelectedIndexChanged
         Dim n As Decimal = 0
         ' This uses the same tolerance table as the 5-band tolerance band, so the two lists must
         ' change together.
@@ -334,20 +334,20 @@ Partial Public Class Form1
         t555.Text = n
         col3()
     End Sub
-    Private Sub TextBox111_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox111_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox111.TextChanged
         ' This follows the same K and M thresholds as TextBox11, at 1000 and 1000000. It reads
         ' TextBox111 and writes TextBox222.
         If CDbl(TextBox111.Text) >= 1000000 Then TextBox222.Text = CDbl(TextBox111.Text) / 1000000 & "M"
         If CDbl(TextBox111.Text) >= 1000 And CDbl(TextBox111.Text) < 1000000 Then TextBox222.Text = CDbl(TextBox111.Text) / 1000 & "K"
         If CDbl(TextBox111.Text) < 1000 Then TextBox222.Text = (TextBox111.Text)
     End Sub
-    Private Sub TextBox444_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox444_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox444.TextChanged
         ' This reads TextBox666 and writes TextBox444, so the source must parse as a number.
         If CDbl(TextBox666.Text) >= 1000000 Then TextBox444.Text = CDbl(TextBox666.Text) / 1000000 & "M"
         If CDbl(TextBox666.Text) >= 1000 And CDbl(TextBox666.Text) < 1000000 Then TextBox444.Text = CDbl(TextBox666.Text) / 1000 & "K"
         If CDbl(TextBox666.Text) < 1000 Then TextBox444.Text = (TextBox666.Text)
     End Sub
-    Private Sub TextBox555_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox555_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox555.TextChanged
         ' This reads TextBox777 and writes TextBox555. CDbl throws on empty or non-numeric text.
         If CDbl(TextBox777.Text) >= 1000000 Then TextBox555.Text = CDbl(TextBox777.Text) / 1000000 & "M"
         If CDbl(TextBox777.Text) >= 1000 And CDbl(TextBox777.Text) < 1000000 Then TextBox555.Text = CDbl(TextBox777.Text) / 1000 & "K"
@@ -360,7 +360,7 @@ Partial Public Class Form1
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
         End
     End Sub
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         ' The empty second argument gives the default OK-only message box.
         MsgBox("Welcome to my resistors color code program 1.0V" & vbCrLf & vbCrLf & _
        "This program is helpful for electronics beginners." & vbCrLf & _
