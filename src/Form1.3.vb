@@ -16,13 +16,13 @@ Partial Public Class Form1
         ' This is the same joining as in col but with three digit bands. For example, "4", "7" and
         ' "2" become 472, and a multiplier of 10 gives 4720.
         Dim q1 As Decimal = t111.Text & t222.Text & t333.Text
-        Dim v1 As Decimal = q1 * Val(t444.Text)
+        Dim v1 As Decimal = q1 * Num(t444.Text)
         TextBox111.Text = v1
         TextBox333.Text = t555.Text
-        TextBox666.Text = ((100.0 + Val(t555.Text)) / 100.0) * Val(TextBox111.Text)
-        TextBox444.Text = Val(TextBox666.Text)
-        TextBox777.Text = ((100.0 - Val(t555.Text)) / 100.0) * Val(TextBox111.Text)
-        TextBox555.Text = Val(TextBox777.Text)
+        TextBox666.Text = ((100.0 + Num(t555.Text)) / 100.0) * Num(TextBox111.Text)
+        TextBox444.Text = Num(TextBox666.Text)
+        TextBox777.Text = ((100.0 - Num(t555.Text)) / 100.0) * Num(TextBox111.Text)
+        TextBox555.Text = Num(TextBox777.Text)
 
     End Sub
 
@@ -31,13 +31,13 @@ Partial Public Class Form1
         ' Three digit bands are joined as text. For example, "1", "0" and "0" become 100, and a
         ' multiplier of 1000 gives 100000.
         Dim q1 As Decimal = t11.Text & t22.Text & t33.Text
-        Dim v1 As Decimal = q1 * Val(t44.Text)
+        Dim v1 As Decimal = q1 * Num(t44.Text)
         TextBox11.Text = v1
         TextBox33.Text = t55.Text
-        TextBox66.Text = ((100.0 + Val(t55.Text)) / 100.0) * Val(TextBox11.Text)
-        TextBox44.Text = Val(TextBox66.Text)
-        TextBox77.Text = ((100.0 - Val(t55.Text)) / 100.0) * Val(TextBox11.Text)
-        TextBox55.Text = Val(TextBox77.Text)
+        TextBox66.Text = ((100.0 + Num(t55.Text)) / 100.0) * Num(TextBox11.Text)
+        TextBox44.Text = Num(TextBox66.Text)
+        TextBox77.Text = ((100.0 - Num(t55.Text)) / 100.0) * Num(TextBox11.Text)
+        TextBox55.Text = Num(TextBox77.Text)
 
     End Sub
 
@@ -47,21 +47,29 @@ Partial Public Class Form1
         ' The two digit bands are joined as text before conversion, so "4" and "7" become "47"
         ' rather than 11. Times a multiplier of 100, that gives 4700 ohms.
         Dim q5 As Decimal = t1.Text & t2.Text
-        Dim v7 As Decimal = q5 * Val(t3.Text)
+        Dim v7 As Decimal = q5 * Num(t3.Text)
         TextBox1.Text = v7
         TextBox3.Text = t4.Text
         ' The upper limit scales the nominal value by (100 + tolerance) / 100. For example, 4700
         ' at 5 gives 1.05 × 4700 = 4935.
-        TextBox6.Text = ((100.0 + Val(t4.Text)) / 100.0) * Val(TextBox1.Text)
+        TextBox6.Text = ((100.0 + Num(t4.Text)) / 100.0) * Num(TextBox1.Text)
         ' This copies the upper limit from TextBox6 into TextBox4. TextBox4_TextChanged then
         ' rewrites TextBox4 from TextBox6 in K or M form.
-        TextBox4.Text = Val(TextBox6.Text)
+        TextBox4.Text = Num(TextBox6.Text)
         ' The lower limit uses (100 − tolerance) / 100. For example, 4700 at 5 gives 0.95 × 4700 =
         ' 4465.
-        TextBox7.Text = ((100.0 - Val(t4.Text)) / 100.0) * Val(TextBox1.Text)
-        TextBox5.Text = Val(TextBox7.Text)
+        TextBox7.Text = ((100.0 - Num(t4.Text)) / 100.0) * Num(TextBox1.Text)
+        TextBox5.Text = Num(TextBox7.Text)
 
     End Sub
+
+    ' The bands and results are written in the current culture's number format, so they are read
+    ' back in it: "0,1" is 0.1 where the decimal separator is a comma. A band not chosen yet
+    ' leaves its box empty, which reads as 0.
+    Function Num(ByVal s As String) As Double
+        If s = "" Then Return 0
+        Return CDbl(s)
+    End Function
 
     Private Sub lst4b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b1.SelectedIndexChanged
         ' The first band has no Black case. Any item that matches no case leaves the digit at 0

@@ -150,4 +150,25 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FractionsAreReadInTheCulturesNumberFormat()
+        Dim old = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using f = Shown()
+                Assert.Equal({"10", "10,1", "9,9"}, Texts(f, "TextBox2", "TextBox4", "TextBox5"))
+                Choose(f, "lst4b", "Yellow", "Violet", "Gold", "Green")
+                Assert.Equal({"4,7", "0,5", "4,7235", "4,6765"}, Texts(f, "TextBox2", "TextBox3", "TextBox4", "TextBox5"))
+                Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+                Choose(f, "lst5b", "Brown", "Black", "Black", "Gold", "Blue")
+                Assert.Equal({"10", "10,025", "9,975"}, Texts(f, "TextBox22", "TextBox44", "TextBox55"))
+                Find(Of TabControl)(f, "TabControl1").SelectedIndex = 2
+                Choose(f, "lst6b", "Yellow", "Violet", "Black", "Silver", "Grey")
+                Assert.Equal({"4,7", "4,70235", "4,69765"}, Texts(f, "TextBox222", "TextBox444", "TextBox555"))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = old
+        End Try
+    End Sub
+
 End Class
