@@ -309,7 +309,6 @@ Partial Public Class Form1
                 lst6b6.SetSelected(0, True)
 
         End Select
-        Dim ua As Integer
     End Sub
 
     Private Sub lst5b1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst5b1.SelectedIndexChanged

@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
     Private Sub lst5b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst5b4.SelectedIndexChanged
         ' This stays 0 if the selected item matches no case, so an unexpected item shows 0 rather
         ' than a multiplier.
@@ -367,7 +365,4 @@ Partial Public Class Form1
        "It works for (4 Band, 5 Band & 6 Band resistors)." & vbCrLf & vbCrLf & _
        "Programmed by MELBEVIA ^_^" & vbCrLf & "Thanks for using my program…", , "MELBEVIA")
     End Sub
-
-#End Region
-
 End Class

@@ -1,4 +1,3 @@
-Imports System.IO.IsolatedStorage
 Imports Microsoft.VisualBasic
 Imports System.Drawing
 Imports System.Windows.Forms
