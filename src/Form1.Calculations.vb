@@ -150,85 +150,85 @@ Partial Public Class Form1
 
     Private Sub lst4b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b3.SelectedIndexChanged
         ' The multiplier is a power of ten, from 1 for Black up to 1000000000 for White.
-        Dim nubs As Decimal = 0
+        Dim multiplier As Decimal = 0
         Select Case lst4b3.SelectedItem
             Case "Black"
-                nubs = 1
+                multiplier = 1
                 lbl4b3.BackColor = Color.Black
             Case "Brown"
-                nubs = 10
+                multiplier = 10
                 lbl4b3.BackColor = Color.SaddleBrown
             Case "Red"
-                nubs = 100
+                multiplier = 100
                 lbl4b3.BackColor = Color.Red
             Case "Orange"
-                nubs = 1000
+                multiplier = 1000
                 lbl4b3.BackColor = Color.DarkOrange
             Case "Yellow"
-                nubs = 10000
+                multiplier = 10000
                 lbl4b3.BackColor = Color.Yellow
             Case "Green"
-                nubs = 100000
+                multiplier = 100000
                 lbl4b3.BackColor = Color.Green
             Case "Blue"
-                nubs = 1000000
+                multiplier = 1000000
                 lbl4b3.BackColor = Color.Blue
             Case "Violet"
-                nubs = 10000000
+                multiplier = 10000000
                 lbl4b3.BackColor = Color.DarkViolet
             Case "Grey"
-                nubs = 100000000
+                multiplier = 100000000
                 lbl4b3.BackColor = Color.Gray
             Case "White"
-                nubs = 1000000000
+                multiplier = 1000000000
                 lbl4b3.BackColor = Color.White
             Case "Gold"
                 ' The D suffix keeps these fractional multipliers as Decimal. Gold then turns 47
                 ' into 4.7 ohms, and Silver turns it into 0.47.
-                nubs = 0.1D
+                multiplier = 0.1D
                 lbl4b3.BackColor = Color.Gold
             Case "Silver"
-                nubs = 0.01D
+                multiplier = 0.01D
                 lbl4b3.BackColor = Color.Silver
         End Select
 
-        t3.Text = nubs
+        t3.Text = multiplier
         col()
     End Sub
 
     Private Sub lst4b4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b4.SelectedIndexChanged
         ' A colour not listed here leaves the tolerance at 0, so both limits equal the nominal
         ' value.
-        Dim babs As Decimal = 0
+        Dim tolerance As Decimal = 0
         Select Case lst4b4.SelectedItem
 
             Case "Brown"
-                babs = 1
+                tolerance = 1
                 lbl4b4.BackColor = Color.SaddleBrown
             Case "Red"
-                babs = 2
+                tolerance = 2
                 lbl4b4.BackColor = Color.Red
             Case "Green"
                 ' Tolerance values are percentages, so 0.5 here means plus or minus 0.5 percent.
-                babs = 0.5D
+                tolerance = 0.5D
                 lbl4b4.BackColor = Color.Green
             Case "Blue"
-                babs = 0.25D
+                tolerance = 0.25D
                 lbl4b4.BackColor = Color.Blue
             Case "Violet"
-                babs = 0.1D
+                tolerance = 0.1D
                 lbl4b4.BackColor = Color.DarkViolet
             Case "Grey"
-                babs = 0.05D
+                tolerance = 0.05D
                 lbl4b4.BackColor = Color.Gray
             Case "Gold"
-                babs = 5
+                tolerance = 5
                 lbl4b4.BackColor = Color.Gold
             Case "Silver"
-                babs = 10
+                tolerance = 10
                 lbl4b4.BackColor = Color.Silver
         End Select
-        t4.Text = babs
+        t4.Text = tolerance
         col()
     End Sub
 

@@ -4,86 +4,86 @@ Partial Public Class Form1
     Private Sub lst5b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst5b4.SelectedIndexChanged
         ' This stays 0 if the selected item matches no case, so an unexpected item shows 0 rather
         ' than a multiplier.
-        Dim I As Decimal = 0
+        Dim multiplier As Decimal = 0
         Select Case lst5b4.SelectedItem
             ' The multiplier is 10 raised to the colour's digit, so Black is 1 and White is
             ' 1,000,000,000. Gold and Silver go below one, to 0.1 and 0.01.
             Case "Black"
-                I = 1
+                multiplier = 1
                 lbl5b4.BackColor = System.Drawing.Color.Black
             Case "Brown"
-                I = 10
+                multiplier = 10
                 lbl5b4.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                I = 100
+                multiplier = 100
                 lbl5b4.BackColor = System.Drawing.Color.Red
             Case "Orange"
-                I = 1000
+                multiplier = 1000
                 lbl5b4.BackColor = System.Drawing.Color.DarkOrange
             Case "Yellow"
-                I = 10000
+                multiplier = 10000
                 lbl5b4.BackColor = System.Drawing.Color.Yellow
             Case "Green"
-                I = 100000
+                multiplier = 100000
                 lbl5b4.BackColor = System.Drawing.Color.Green
             Case "Blue"
-                I = 1000000
+                multiplier = 1000000
                 lbl5b4.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                I = 10000000
+                multiplier = 10000000
                 lbl5b4.BackColor = System.Drawing.Color.DarkViolet
             Case "Grey"
-                I = 100000000
+                multiplier = 100000000
                 lbl5b4.BackColor = System.Drawing.Color.Gray
             Case "White"
-                I = 1000000000
+                multiplier = 1000000000
                 lbl5b4.BackColor = System.Drawing.Color.White
             Case "Gold"
-                I = 0.1
+                multiplier = 0.1
                 lbl5b4.BackColor = System.Drawing.Color.Gold
             Case "Silver"
-                I = 0.01
+                multiplier = 0.01
                 lbl5b4.BackColor = System.Drawing.Color.Silver
         End Select
         ' The Decimal is converted to text implicitly, so 0.1 appears as "0.1" and 1000000 as
         ' "1000000".
-        t44.Text = I
+        t44.Text = multiplier
         col2()
     End Sub
     Private Sub lst5b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst5b5.SelectedIndexChanged
         ' Tolerance is a percentage. It stays 0 if the item is not one of the eight tolerance
         ' colours.
-        Dim J As Decimal = 0
+        Dim tolerance As Decimal = 0
         Select Case lst5b5.SelectedItem
             Case "Brown"
-                J = 1
+                tolerance = 1
                 lbl5b5.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                J = 2
+                tolerance = 2
                 lbl5b5.BackColor = System.Drawing.Color.Red
             Case "Green"
-                J = 0.5
+                tolerance = 0.5
                 lbl5b5.BackColor = System.Drawing.Color.Green
             Case "Blue"
-                J = 0.25
+                tolerance = 0.25
                 lbl5b5.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                J = 0.1
+                tolerance = 0.1
                 lbl5b5.BackColor = System.Drawing.Color.DarkViolet
             Case "Grey"
-                J = 0.05
+                tolerance = 0.05
                 lbl5b5.BackColor = System.Drawing.Color.Gray
             ' Gold and Silver are the loosest tolerances here, at 5 and 10 percent. They are not
             ' fractions like the multiplier Gold and Silver.
             Case "Gold"
-                J = 5
+                tolerance = 5
                 lbl5b5.BackColor = System.Drawing.Color.Gold
             Case "Silver"
-                J = 10
+                tolerance = 10
                 lbl5b5.BackColor = System.Drawing.Color.Silver
 
         End Select
-        t55.Text = J
+        t55.Text = tolerance
         col2()
     End Sub
     Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.TextChanged
@@ -113,223 +113,221 @@ Partial Public Class Form1
     Private Sub lst6b6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b6.SelectedIndexChanged
         ' This is the temperature coefficient in ppm per kelvin. It is 0 for a colour not listed,
         ' such as Black, Green or Grey.
-        Dim Y As Decimal = 0
+        Dim ppm As Decimal = 0
         Select Case lst6b6.SelectedItem
             Case "Brown"
-                Y = 100
+                ppm = 100
                 lbl6b6.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                Y = 50
+                ppm = 50
                 lbl6b6.BackColor = System.Drawing.Color.Red
             Case "Orange"
-                Y = 15
+                ppm = 15
                 lbl6b6.BackColor = System.Drawing.Color.DarkOrange
             Case "Yellow"
-                Y = 25
+                ppm = 25
                 lbl6b6.BackColor = System.Drawing.Color.Yellow
             Case "Blue"
-                Y = 10
+                ppm = 10
                 lbl6b6.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                Y = 5
+                ppm = 5
                 lbl6b6.BackColor = System.Drawing.Color.DarkViolet
             Case "White"
-                Y = 1
+                ppm = 1
                 lbl6b6.BackColor = System.Drawing.Color.White
         End Select
         ' Unlike the other band handlers, this one writes its value without a following col call.
-        TextBox13.Text = Y
+        TextBox13.Text = ppm
     End Sub
     Private Sub lst6b1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b1.SelectedIndexChanged
         ' The first digit has no Black case, so a leading zero cannot be chosen. An unmatched item
         ' leaves this at 0.
-        Dim U As Decimal = 0
+        Dim nums As Decimal = 0
         Select Case lst6b1.SelectedItem
             Case "Brown"
-                U = 1
+                nums = 1
                 lbl6b1.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                U = 2
+                nums = 2
                 lbl6b1.BackColor = System.Drawing.Color.Red
             Case "Orange"
-                U = 3
+                nums = 3
                 lbl6b1.BackColor = System.Drawing.Color.DarkOrange
             Case "Yellow"
-                U = 4
+                nums = 4
                 lbl6b1.BackColor = System.Drawing.Color.Yellow
             Case "Green"
-                U = 5
+                nums = 5
                 lbl6b1.BackColor = System.Drawing.Color.Green
             Case "Blue"
-                U = 6
+                nums = 6
                 lbl6b1.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                U = 7
+                nums = 7
                 lbl6b1.BackColor = System.Drawing.Color.DarkViolet
             Case "Grey"
-                U = 8
+                nums = 8
                 lbl6b1.BackColor = System.Drawing.Color.Gray
             Case "White"
-                U = 9
+                nums = 9
                 lbl6b1.BackColor = System.Drawing.Color.White
         End Select
-        t111.Text = U
+        t111.Text = nums
         col3()
     End Sub
     Private Sub lst6b2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b2.SelectedIndexChanged
-        Dim M As Decimal = 0
+        Dim nums As Decimal = 0
         ' The second and third digits accept Black as 0, unlike the first.
         Select Case lst6b2.SelectedItem
             Case "Black"
-                M = 0
+                nums = 0
                 lbl6b2.BackColor = System.Drawing.Color.Black
             Case "Brown"
-                M = 1
+                nums = 1
                 lbl6b2.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                M = 2
+                nums = 2
                 lbl6b2.BackColor = System.Drawing.Color.Red
             Case "Orange"
-                M = 3
+                nums = 3
                 lbl6b2.BackColor = System.Drawing.Color.DarkOrange
             Case "Yellow"
-                M = 4
+                nums = 4
                 lbl6b2.BackColor = System.Drawing.Color.Yellow
             Case "Green"
-                M = 5
+                nums = 5
                 lbl6b2.BackColor = System.Drawing.Color.Green
             Case "Blue"
-                M = 6
+                nums = 6
                 lbl6b2.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                M = 7
+                nums = 7
                 lbl6b2.BackColor = System.Drawing.Color.DarkViolet
             Case "Grey"
-                M = 8
+                nums = 8
                 lbl6b2.BackColor = System.Drawing.Color.Gray
             Case "White"
-                M = 9
+                nums = 9
                 lbl6b2.BackColor = System.Drawing.Color.White
         End Select
-        t222.Text = M
+        t222.Text = nums
         col3()
     End Sub
     Private Sub lst6b3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b3.SelectedIndexChanged
-        Dim N As Decimal = 0
+        Dim nums As Decimal = 0
         Select Case lst6b3.SelectedItem
             Case "Black"
-                N = 0
+                nums = 0
                 lbl6b3.BackColor = System.Drawing.Color.Black
             Case "Brown"
-                N = 1
+                nums = 1
                 lbl6b3.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                N = 2
+                nums = 2
                 lbl6b3.BackColor = System.Drawing.Color.Red
             Case "Orange"
-                N = 3
+                nums = 3
                 lbl6b3.BackColor = System.Drawing.Color.DarkOrange
             Case "Yellow"
-                N = 4
+                nums = 4
                 lbl6b3.BackColor = System.Drawing.Color.Yellow
             Case "Green"
-                N = 5
+                nums = 5
                 lbl6b3.BackColor = System.Drawing.Color.Green
             Case "Blue"
-                N = 6
+                nums = 6
                 lbl6b3.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                N = 7
+                nums = 7
                 lbl6b3.BackColor = System.Drawing.Color.DarkViolet
             Case "Grey"
-                N = 8
+                nums = 8
                 lbl6b3.BackColor = System.Drawing.Color.Gray
             Case "White"
-                N = 9
+                nums = 9
                 lbl6b3.BackColor = System.Drawing.Color.White
         End Select
-        t333.Text = N
+        t333.Text = nums
         col3()
     End Sub
     Private Sub lst6b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b4.SelectedIndexChanged
-        ' VB names are not case-sensitive, so this m must not share a method with an M. Here it is
-        ' local to this handler.
-        Dim m As Decimal = 0
+        Dim multiplier As Decimal = 0
         ' This uses the same multiplier table as the 5-band multiplier. Change the two together to
         ' keep them in step.
         Select Case lst6b4.SelectedItem
             Case "Black"
-                m = 1
+                multiplier = 1
                 lbl6b4.BackColor = System.Drawing.Color.Black
             Case "Brown"
-                m = 10
+                multiplier = 10
                 lbl6b4.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                m = 100
+                multiplier = 100
                 lbl6b4.BackColor = System.Drawing.Color.Red
             Case "Orange"
-                m = 1000
+                multiplier = 1000
                 lbl6b4.BackColor = System.Drawing.Color.DarkOrange
             Case "Yellow"
-                m = 10000
+                multiplier = 10000
                 lbl6b4.BackColor = System.Drawing.Color.Yellow
             Case "Green"
-                m = 100000
+                multiplier = 100000
                 lbl6b4.BackColor = System.Drawing.Color.Green
             Case "Blue"
-                m = 1000000
+                multiplier = 1000000
                 lbl6b4.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                m = 10000000
+                multiplier = 10000000
                 lbl6b4.BackColor = System.Drawing.Color.DarkViolet
             Case "Grey"
-                m = 100000000
+                multiplier = 100000000
                 lbl6b4.BackColor = System.Drawing.Color.Gray
             Case "White"
-                m = 1000000000
+                multiplier = 1000000000
                 lbl6b4.BackColor = System.Drawing.Color.White
             Case "Gold"
-                m = 0.1
+                multiplier = 0.1
                 lbl6b4.BackColor = System.Drawing.Color.Gold
             Case "Silver"
-                m = 0.01
+                multiplier = 0.01
                 lbl6b4.BackColor = System.Drawing.Color.Silver
         End Select
-        t444.Text = m
+        t444.Text = multiplier
         col3()
     End Sub
     Private Sub lst6b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b5.SelectedIndexChanged
-        Dim n As Decimal = 0
+        Dim tolerance As Decimal = 0
         ' This uses the same tolerance table as the 5-band tolerance band, so the two lists must
         ' change together.
         Select Case lst6b5.SelectedItem
             Case "Brown"
-                n = 1
+                tolerance = 1
                 lbl6b5.BackColor = System.Drawing.Color.SaddleBrown
             Case "Red"
-                n = 2
+                tolerance = 2
                 lbl6b5.BackColor = System.Drawing.Color.Red
             Case "Green"
-                n = 0.5
+                tolerance = 0.5
                 lbl6b5.BackColor = System.Drawing.Color.Green
             Case "Blue"
-                n = 0.25
+                tolerance = 0.25
                 lbl6b5.BackColor = System.Drawing.Color.Blue
             Case "Violet"
-                n = 0.1
+                tolerance = 0.1
                 lbl6b5.BackColor = System.Drawing.Color.DarkViolet
             Case "Grey"
-                n = 0.05
+                tolerance = 0.05
                 lbl6b5.BackColor = System.Drawing.Color.Gray
             Case "Gold"
-                n = 5
+                tolerance = 5
                 lbl6b5.BackColor = System.Drawing.Color.Gold
             Case "Silver"
-                n = 10
+                tolerance = 10
                 lbl6b5.BackColor = System.Drawing.Color.Silver
 
         End Select
-        t555.Text = n
+        t555.Text = tolerance
         col3()
     End Sub
     Private Sub TextBox111_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox111.TextChanged
