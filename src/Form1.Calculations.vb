@@ -12,12 +12,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Sub col3()
-        ' This is the same joining as in col but with three digit bands. For example, "4", "7" and
-        ' "2" become 472, and a multiplier of 10 gives 4720.
-        Dim q1 As Decimal = t111.Text & t222.Text & t333.Text
-        Dim v1 As Decimal = q1 * Num(t444.Text)
-        TextBox111.Text = v1
+    Sub Calculate6Band()
+        ' This is the same joining as in Calculate4Band but with three digit bands. For example,
+        ' "4", "7" and "2" become 472, and a multiplier of 10 gives 4720.
+        Dim digits As Decimal = t111.Text & t222.Text & t333.Text
+        Dim ohms As Decimal = digits * Num(t444.Text)
+        TextBox111.Text = ohms
         TextBox333.Text = t555.Text
         TextBox666.Text = ((100.0 + Num(t555.Text)) / 100.0) * Num(TextBox111.Text)
         TextBox444.Text = Num(TextBox666.Text)
@@ -26,13 +26,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Sub col2()
+    Sub Calculate5Band()
 
         ' Three digit bands are joined as text. For example, "1", "0" and "0" become 100, and a
         ' multiplier of 1000 gives 100000.
-        Dim q1 As Decimal = t11.Text & t22.Text & t33.Text
-        Dim v1 As Decimal = q1 * Num(t44.Text)
-        TextBox11.Text = v1
+        Dim digits As Decimal = t11.Text & t22.Text & t33.Text
+        Dim ohms As Decimal = digits * Num(t44.Text)
+        TextBox11.Text = ohms
         TextBox33.Text = t55.Text
         TextBox66.Text = ((100.0 + Num(t55.Text)) / 100.0) * Num(TextBox11.Text)
         TextBox44.Text = Num(TextBox66.Text)
@@ -42,13 +42,13 @@ Partial Public Class Form1
     End Sub
 
 
-    Sub col()
+    Sub Calculate4Band()
 
         ' The two digit bands are joined as text before conversion, so "4" and "7" become "47"
         ' rather than 11. Times a multiplier of 100, that gives 4700 ohms.
-        Dim q5 As Decimal = t1.Text & t2.Text
-        Dim v7 As Decimal = q5 * Num(t3.Text)
-        TextBox1.Text = v7
+        Dim digits As Decimal = t1.Text & t2.Text
+        Dim ohms As Decimal = digits * Num(t3.Text)
+        TextBox1.Text = ohms
         TextBox3.Text = t4.Text
         ' The upper limit scales the nominal value by (100 + tolerance) / 100. For example, 4700
         ' at 5 gives 1.05 × 4700 = 4935.
@@ -107,7 +107,7 @@ Partial Public Class Form1
         ' Every band change writes its value and then recalculates, so the nominal value and both
         ' limits always reflect the current selections.
         t1.Text = nums
-        col()
+        Calculate4Band()
     End Sub
 
     Private Sub lst4b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b2.SelectedIndexChanged
@@ -145,7 +145,7 @@ Partial Public Class Form1
                 lbl4b2.BackColor = Color.White
         End Select
         t2.Text = nums
-        col()
+        Calculate4Band()
     End Sub
 
     Private Sub lst4b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b3.SelectedIndexChanged
@@ -193,7 +193,7 @@ Partial Public Class Form1
         End Select
 
         t3.Text = multiplier
-        col()
+        Calculate4Band()
     End Sub
 
     Private Sub lst4b4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst4b4.SelectedIndexChanged
@@ -229,7 +229,7 @@ Partial Public Class Form1
                 lbl4b4.BackColor = Color.Silver
         End Select
         t4.Text = tolerance
-        col()
+        Calculate4Band()
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
@@ -343,7 +343,7 @@ Partial Public Class Form1
                 lbl5b1.BackColor = Color.White
         End Select
         t11.Text = nums
-        col2()
+        Calculate5Band()
     End Sub
 
     Private Sub lst5b2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst5b2.SelectedIndexChanged
@@ -381,7 +381,7 @@ Partial Public Class Form1
                 lbl5b2.BackColor = Color.White
         End Select
         t22.Text = nums
-        col2()
+        Calculate5Band()
     End Sub
 
     Private Sub lst5b3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst5b3.SelectedIndexChanged
@@ -420,7 +420,7 @@ Partial Public Class Form1
         End Select
 
         t33.Text = nums
-        col2()
+        Calculate5Band()
     End Sub
 
 End Class

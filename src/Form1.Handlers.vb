@@ -48,7 +48,7 @@ Partial Public Class Form1
         ' The Decimal is converted to text implicitly, so 0.1 appears as "0.1" and 1000000 as
         ' "1000000".
         t44.Text = multiplier
-        col2()
+        Calculate5Band()
     End Sub
     Private Sub lst5b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst5b5.SelectedIndexChanged
         ' Tolerance is a percentage. It stays 0 if the item is not one of the eight tolerance
@@ -84,7 +84,7 @@ Partial Public Class Form1
 
         End Select
         t55.Text = tolerance
-        col2()
+        Calculate5Band()
     End Sub
     Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.TextChanged
         ' CDbl throws if the text is empty or not numeric, so TextBox11 must hold a number before
@@ -137,7 +137,7 @@ Partial Public Class Form1
                 ppm = 1
                 lbl6b6.BackColor = System.Drawing.Color.White
         End Select
-        ' Unlike the other band handlers, this one writes its value without a following col call.
+        ' Unlike the other band handlers, this one writes its value without a following calculation.
         TextBox13.Text = ppm
     End Sub
     Private Sub lst6b1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b1.SelectedIndexChanged
@@ -174,7 +174,7 @@ Partial Public Class Form1
                 lbl6b1.BackColor = System.Drawing.Color.White
         End Select
         t111.Text = nums
-        col3()
+        Calculate6Band()
     End Sub
     Private Sub lst6b2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b2.SelectedIndexChanged
         Dim nums As Decimal = 0
@@ -212,7 +212,7 @@ Partial Public Class Form1
                 lbl6b2.BackColor = System.Drawing.Color.White
         End Select
         t222.Text = nums
-        col3()
+        Calculate6Band()
     End Sub
     Private Sub lst6b3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b3.SelectedIndexChanged
         Dim nums As Decimal = 0
@@ -249,7 +249,7 @@ Partial Public Class Form1
                 lbl6b3.BackColor = System.Drawing.Color.White
         End Select
         t333.Text = nums
-        col3()
+        Calculate6Band()
     End Sub
     Private Sub lst6b4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b4.SelectedIndexChanged
         Dim multiplier As Decimal = 0
@@ -294,7 +294,7 @@ Partial Public Class Form1
                 lbl6b4.BackColor = System.Drawing.Color.Silver
         End Select
         t444.Text = multiplier
-        col3()
+        Calculate6Band()
     End Sub
     Private Sub lst6b5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst6b5.SelectedIndexChanged
         Dim tolerance As Decimal = 0
@@ -328,7 +328,7 @@ Partial Public Class Form1
 
         End Select
         t555.Text = tolerance
-        col3()
+        Calculate6Band()
     End Sub
     Private Sub TextBox111_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox111.TextChanged
         ' This follows the same K and M thresholds as TextBox11, at 1000 and 1000000. It reads
